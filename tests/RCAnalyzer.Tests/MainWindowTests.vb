@@ -1,6 +1,3 @@
-Imports System.IO
-Imports RC_Analyzer
-
 ' Drives the real frm_main: clicks Browse... and answers the real dialogs from a Windows Forms
 ' Timer, as a user would. session.csv has four rows; broken.csv the same rows and two bad ones.
 Public Class MainWindowTests
