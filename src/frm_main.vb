@@ -27,7 +27,13 @@ Public Class frm_main
             Dim speedsum As Double
             Dim dist, lttt, lgtt, spt, altt, maxspeed, avgspeed, maxalt, minalt, zoom As Double
             'Get the number of lines
-            alltext = My.Computer.FileSystem.ReadAllText(tbx_sourcefile.Text)
+            Try
+                alltext = My.Computer.FileSystem.ReadAllText(tbx_sourcefile.Text)
+            Catch ex As Exception
+                MsgBox(ex.Message & vbNewLine & "TargetSite: " & ex.TargetSite.Name, MsgBoxStyle.Critical, "Fehler")
+                Me.Enabled = True
+                Exit Sub
+            End Try
             ' The line count minus 11 is the x-scale divisor: each sample gets 420/nol px, so
             ' plotted points span x = 25 to 445.
             nol = alltext.Split(vbCrLf).Length - 11

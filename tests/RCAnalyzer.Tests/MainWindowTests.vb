@@ -80,6 +80,15 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub Load_OfALockedFile_ShowsAnErrorAndEnablesTheWindowAgain()
+        Using File.Open(LogPath("session.csv"), FileMode.Open, FileAccess.Read, FileShare.None)
+            LoadLog("session.csv")
+        End Using
+        Assert.Equal({"Fehler"}, errorBoxes)
+        Assert.True(form.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub Cancel_ChangesNothing()
         LoadLog(Nothing)
         Assert.Equal("", form.tbx_sourcefile.Text)
