@@ -113,7 +113,7 @@ Public Class frm_main
             'Setting labels on general page
             lbl_topspeed.Text = maxspeed & " kph"
             ' This is the mean of sample speeds, not distance over time.
-            lbl_durchschnitt.Text = Math.Round(speedsum / x, 2) & " kph"
+            lbl_durchschnitt.Text = Math.Round(speedsum / Math.Max(x, 1), 2) & " kph"
             lbl_strecke.Text = Math.Round(dist, 2) & " km"
             ' Example: 3725 s gives 1h and round(62.08 - 60) = 2 min.
             lbl_zeitdauer.Text = Math.Floor(currenttime / 3600) & "h " & Math.Round((currenttime / 60) - (Math.Floor(currenttime / 3600)) * 60, 0) & "min"
@@ -140,7 +140,7 @@ Public Class frm_main
             End If
         Next
         If spl.Count > 1 Then
-            e.Graphics.DrawLines(New System.Drawing.Pen(Color.Navy, 1), spl.ToArray)
+            e.Graphics.DrawLines(System.Drawing.Pens.Navy, spl.ToArray)
         End If
     End Sub
 
@@ -149,7 +149,7 @@ Public Class frm_main
         e.Graphics.SmoothingMode = SmoothingMode.HighSpeed
         ' The profile is drawn before the grid so the grid lines stay visible on top.
         If apl.Count > 1 Then
-            e.Graphics.DrawLines(New System.Drawing.Pen(Color.BurlyWood, 1), apl.ToArray)
+            e.Graphics.DrawLines(System.Drawing.Pens.BurlyWood, apl.ToArray)
         End If
         For i = 16.666 To 240 Step 16.666
             currenty = TabPage10.Height - i
