@@ -25,7 +25,7 @@ Public Class frm_main
             Dim x As Integer
             Dim starttime As Integer
             Dim speedsum As Double
-            Dim dist, lttt, lgtt, spt, altt, maxspeed, avgspeed, maxalt, minalt, zoom As Double
+            Dim dist, latitude, longitude, speed, altitude, maxspeed, avgspeed, maxalt, minalt, gforce As Double
             'Get the number of lines
             Try
                 alltext = My.Computer.FileSystem.ReadAllText(tbx_sourcefile.Text)
@@ -79,20 +79,20 @@ Public Class frm_main
                         speedsum += rowdata(8)
                         dist = rowdata(3)
                         avgspeed = rowdata(4)
-                        lttt = rowdata(5)
-                        lgtt = rowdata(6)
-                        spt = rowdata(8)
-                        altt = rowdata(10)
+                        latitude = rowdata(5)
+                        longitude = rowdata(6)
+                        speed = rowdata(8)
+                        altitude = rowdata(10)
                         ' Example: columns 0.3 and 0.4 give 0.5 G.
-                        zoom = Math.Sqrt((rowdata(12) ^ 2) + (rowdata(13) ^ 2))
-                        lbx_gpstracks.Items.Add(currenttime & "s | " & lttt & " | " & lgtt & " | " & altt & "m | " & zoom & "G | " & avgspeed)
+                        gforce = Math.Sqrt((rowdata(12) ^ 2) + (rowdata(13) ^ 2))
+                        lbx_gpstracks.Items.Add(currenttime & "s | " & latitude & " | " & longitude & " | " & altitude & "m | " & gforce & "G | " & avgspeed)
                         ' One pixel per kph upward from y = 250, the tab height. Example: 120 kph
                         ' plots at y = 130, matching the 50-kph grid labels.
-                        Dim t As New Point(420 / nol * x + 25, 250 - spt)
+                        Dim t As New Point(420 / nol * x + 25, 250 - speed)
                         spl.Add(t)
                         ' One pixel per 6 m. Example: 1000 m gives 250 - 166.7, about y = 83,
                         ' where the dark 1000 grid line sits.
-                        Dim at As New Point(420 / nol * x + 25, 250 - (altt / 6))
+                        Dim at As New Point(420 / nol * x + 25, 250 - (altitude / 6))
                         apl.Add(at)
                         ' A baseline point after each altitude point makes DrawLines drop to the
                         ' axis, so the profile reads as filled bars.
