@@ -88,16 +88,13 @@ Public Class frm_main
                         lbx_gpstracks.Items.Add(currenttime & "s | " & latitude & " | " & longitude & " | " & altitude & "m | " & gforce & "G | " & avgspeed)
                         ' One pixel per kph upward from y = 250, the tab height. Example: 120 kph
                         ' plots at y = 130, matching the 50-kph grid labels.
-                        Dim t As New Point(420 / nol * x + 25, 250 - speed)
-                        spl.Add(t)
+                        spl.Add(New Point(420 / nol * x + 25, 250 - speed))
                         ' One pixel per 6 m. Example: 1000 m gives 250 - 166.7, about y = 83,
                         ' where the dark 1000 grid line sits.
-                        Dim at As New Point(420 / nol * x + 25, 250 - (altitude / 6))
-                        apl.Add(at)
+                        apl.Add(New Point(420 / nol * x + 25, 250 - (altitude / 6)))
                         ' A baseline point after each altitude point makes DrawLines drop to the
                         ' axis, so the profile reads as filled bars.
-                        Dim b As New Point(420 / nol * x + 25, 250)
-                        apl.Add(b)
+                        apl.Add(New Point(420 / nol * x + 25, 250))
                         ' x counts only rows that parsed fully. A failing row shows a message and
                         ' is skipped.
                         x = x + 1
