@@ -7,7 +7,7 @@ Public Class frm_main
 
     Private Sub bt_browse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_browse.Click
         If ofile.ShowDialog = Windows.Forms.DialogResult.OK Then
-            'Set the bastion to disabled, then load stuff
+            'Set the form to disabled, then load stuff
             Me.Enabled = False
             tbx_sourcefile.Text = ofile.FileName
             lbx_gpstracks.Items.Clear()
@@ -116,7 +116,7 @@ Public Class frm_main
             lbl_zeitdauer.Text = Math.Floor(currenttime / 3600) & "h " & Math.Round((currenttime / 60) - (Math.Floor(currenttime / 3600)) * 60, 0) & "min"
             lbl_altitudediff.Text = maxalt - minalt & " m"
             lbl_maxaltitude.Text = maxalt & " m"
-            'Set the bastion back, the work is done
+            'Set the form back, the work is done
             Me.Enabled = True
         End If
     End Sub
